@@ -14,6 +14,7 @@ Public Class VisualizarLoginDefaultTests
             Assert.Contains("© " & Now.Year & " -", rodape.lbl_copyright.Text)
             Assert.Equal(Color.Navy, rodape.BackColor)
             Assert.Equal(Color.DarkOrange, rodape.PnlFooter.BackColor)
+            Assert.Equal(New Rectangle(0, 170, 690, 30), rodape.PnlFooter.Bounds)
             Assert.Equal(New Size(141, 40), rodape.pb_logoGalmelio.BackgroundImage.Size)
         End Using
     End Sub

@@ -30,7 +30,7 @@ Namespace Forms
     End Class
 
     Public Enum DockStyle
-        Right = System.Windows.Forms.DockStyle.Right
+        Bottom = System.Windows.Forms.DockStyle.Bottom
     End Enum
 
     Public NotInheritable Class Cursors
