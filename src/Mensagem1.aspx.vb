@@ -8,8 +8,7 @@ Public Class Mensagem1
         Get
             ' Each access repeats the session lookup; if the stored object is not an
             ' IDadosDestaques, the conversion throws.
-            Dim valor As IDadosDestaques = Me.Session(globaisx.SESSION_KEYDestaques)
-            Return valor
+            Return Me.Session(globaisx.SESSION_KEYDestaques)
         End Get
     End Property
     Protected Sub Page_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
